@@ -1,0 +1,56 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ImageList1 As System.Windows.Forms.ImageList
+    Friend WithEvents pB00 As System.Windows.Forms.PictureBox
+    Friend WithEvents pB01 As System.Windows.Forms.PictureBox
+    Friend WithEvents pB02 As System.Windows.Forms.PictureBox
+    Friend WithEvents pB03 As System.Windows.Forms.PictureBox
+    Friend WithEvents pB04 As System.Windows.Forms.PictureBox
+    Friend WithEvents pB05 As System.Windows.Forms.PictureBox
+    Friend WithEvents pB11 As System.Windows.Forms.PictureBox
+    Friend WithEvents pB10 As System.Windows.Forms.PictureBox
+    Friend WithEvents pB09 As System.Windows.Forms.PictureBox
+    Friend WithEvents pB08 As System.Windows.Forms.PictureBox
+    Friend WithEvents pB07 As System.Windows.Forms.PictureBox
+    Friend WithEvents pB06 As System.Windows.Forms.PictureBox
+    Friend WithEvents pB17 As System.Windows.Forms.PictureBox
+    Friend WithEvents pB16 As System.Windows.Forms.PictureBox
+    Friend WithEvents pB15 As System.Windows.Forms.PictureBox
+    Friend WithEvents pB14 As System.Windows.Forms.PictureBox
+    Friend WithEvents pB13 As System.Windows.Forms.PictureBox
+    Friend WithEvents pB12 As System.Windows.Forms.PictureBox
+    Friend WithEvents pB23 As System.Windows.Forms.PictureBox
+    Friend WithEvents pB22 As System.Windows.Forms.PictureBox
+    Friend WithEvents pB21 As System.Windows.Forms.PictureBox
+    Friend WithEvents pB20 As System.Windows.Forms.PictureBox
+    Friend WithEvents pB19 As System.Windows.Forms.PictureBox
+    Friend WithEvents pB18 As System.Windows.Forms.PictureBox
+    Friend WithEvents pB29 As System.Windows.Forms.PictureBox
+    Friend WithEvents pB28 As System.Windows.Forms.PictureBox
+    Friend WithEvents pB27 As System.Windows.Forms.PictureBox
+    Friend WithEvents pB26 As System.Windows.Forms.PictureBox
+    Friend WithEvents pB25 As System.Windows.Forms.PictureBox
+    Friend WithEvents pB24 As System.Windows.Forms.PictureBox
+    Friend WithEvents pB35 As System.Windows.Forms.PictureBox
+    Friend WithEvents pB34 As System.Windows.Forms.PictureBox
+    Friend WithEvents pB33 As System.Windows.Forms.PictureBox
+    Friend WithEvents pB32 As System.Windows.Forms.PictureBox
+    Friend WithEvents pB31 As System.Windows.Forms.PictureBox
+    Friend WithEvents pB30 As System.Windows.Forms.PictureBox
+    Friend WithEvents pB41 As System.Windows.Forms.PictureBox
+    Friend WithEvents pB40 As System.Windows.Forms.PictureBox
+    Friend WithEvents pB39 As System.Windows.Forms.PictureBox
+    Friend WithEvents pB38 As System.Windows.Forms.PictureBox
+    Friend WithEvents pB37 As System.Windows.Forms.PictureBox
+    Friend WithEvents pB36 As System.Windows.Forms.PictureBox
+    Friend WithEvents pB47 As System.Windows.Forms.PictureBox
+    Friend WithEvents pB46 As System.Windows.Forms.PictureBox
+    Friend WithEvents pB45 As System.Windows.Forms.PictureBox
+    Friend WithEvents pB44 As System.Windows.Forms.PictureBox
+    Friend WithEvents pB43 As System.Windows.Forms.PictureBox
+    Friend WithEvents pB42 As System.Windows.Forms.PictureBox
+    Friend WithEvents bC0 As System.Windows.Forms.Button
+    Friend WithEvents bC1 As System.Windows.Forms.Button
+    Friend WithEvents bC2 As System.Windows.Forms.Button
+End Class
