@@ -3,7 +3,7 @@ Partial Public Class Form1
 
     'Wird vom Windows Form-Designer benötigt.
 
-    Private Sub btnPlus_Click(sender As Object, e As EventArgs)
+    Private Sub btnPlus_Click(sender As Object, e As EventArgs) Handles btnPlus.Click
         Scroller = True
         Timer1.Enabled = True
         Dim TempStr As String = TextBox1.Text
@@ -24,7 +24,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub Timer1_Tick(sender As Object, e As EventArgs)
+    Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
         ' Scroller, set on mouse down, chooses the direction for every tick.
         If Scroller = True Then
             Dim TempStr As String = TextBox1.Text
@@ -55,20 +55,20 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub btnPlus_MouseUp(sender As Object, e As MouseEventArgs)
+    Private Sub btnPlus_MouseUp(sender As Object, e As MouseEventArgs) Handles btnPlus.MouseUp
         Timer1.Enabled = False
     End Sub
 
-    Private Sub btnMin_MouseUp(sender As Object, e As MouseEventArgs)
+    Private Sub btnMin_MouseUp(sender As Object, e As MouseEventArgs) Handles btnMin.MouseUp
         Timer1.Enabled = False
     End Sub
 
-    Private Sub btnMin_MouseDown(sender As Object, e As MouseEventArgs)
+    Private Sub btnMin_MouseDown(sender As Object, e As MouseEventArgs) Handles btnMin.MouseDown
         Scroller = False
         Timer1.Enabled = True
     End Sub
 
-    Private Sub btnPlus_MouseDown(sender As Object, e As MouseEventArgs)
+    Private Sub btnPlus_MouseDown(sender As Object, e As MouseEventArgs) Handles btnPlus.MouseDown
         Scroller = True
         Timer1.Enabled = True
     End Sub
