@@ -64,4 +64,33 @@ Public Class Form1Tests
         Raise(form.btnPlus, "OnMouseUp", LeftButton())
         Assert.False(form.Timer1.Enabled)
     End Sub
+
+    Private Function GridBox(i As Integer) As PictureBox
+        Return CType(form.Controls("pB" & i.ToString("D2")), PictureBox)
+    End Function
+
+    <Fact>
+    Public Sub CategoryButtonShowsItsIconsInTheGrid()
+        form.bC10.PerformClick()
+        For i As Integer = 0 To 47
+            Assert.Equal(i < 36, GridBox(i).Image IsNot Nothing)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub GridBoxShowsItsIconAndCode()
+        form.bC2.PerformClick()
+        Raise(form.pB04, "OnClick", EventArgs.Empty)
+        Assert.Equal("S076", form.TextBox1.Text)
+        Assert.NotNull(form.pBmain.Image)
+    End Sub
+
+    <Fact>
+    Public Sub EmptyGridBoxChangesNothing()
+        form.bC0.PerformClick()
+        form.TextBox1.Text = "S123"
+        Raise(form.pB40, "OnClick", EventArgs.Empty)
+        Assert.Equal("S123", form.TextBox1.Text)
+        Assert.Null(form.pBmain.Image)
+    End Sub
 End Class
