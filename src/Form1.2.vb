@@ -79,6 +79,9 @@ Partial Public Class Form1
             pB12, pB13, pB14, pB15, pB16, pB17, pB18, pB19, pB20, pB21, pB22, pB23,
             pB24, pB25, pB26, pB27, pB28, pB29, pB30, pB31, pB32, pB33, pB34, pB35,
             pB36, pB37, pB38, pB39, pB40, pB41, pB42, pB43, pB44, pB45, pB46, pB47}
+        ' Lttl(i) and Ltpe(i) are the title and type labels lTitlei and lTypei of the folder panels.
+        Lttl = New Object() {lTitle0, lTitle1, lTitle2, lTitle3, lTitle4, lTitle5, lTitle6, lTitle7, lTitle8, lTitle9}
+        Ltpe = New Object() {lType0, lType1, lType2, lType3, lType4, lType5, lType6, lType7, lType8, lType9}
     End Sub
 
     Private Sub bC_Click(sender As Object, e As EventArgs) Handles bC0.Click, bC1.Click, bC2.Click, bC3.Click,
@@ -107,6 +110,34 @@ Partial Public Class Form1
             pBmain.Image = sender.Image
             TextBox1.Text = "S" & CInt(sender.Tag).ToString("D3")
         End If
+    End Sub
+
+    Private Sub bBrowse_Click(sender As Object, e As EventArgs) Handles bBrowse.Click
+        If fBrowse.ShowDialog() = DialogResult.OK Then
+            Dim folder As New IO.DirectoryInfo(fBrowse.SelectedPath)
+            lblPath.Text = fBrowse.SelectedPath
+            ' The spaces keep room for PictureBox3 in front of the name.
+            LFolder.Text = "     " & folder.Name
+            Dim names() As String = Array.ConvertAll(folder.GetFiles(), Function(f) f.Name)
+            Array.Sort(names)
+            ListBox1.Items.Clear()
+            ListBox1.Items.AddRange(names)
+            listCount = names.Length
+            bPage0_Click(bPage0, EventArgs.Empty)
+        End If
+    End Sub
+
+    Private Sub bPage0_Click(sender As Object, e As EventArgs) Handles bPage0.Click
+        ' Page 1 shows the first ten files; the panels past the last file are emptied.
+        For i As Integer = 0 To 9
+            If i < listCount Then
+                Lttl(i).Text = IO.Path.GetFileNameWithoutExtension(ListBox1.Items(i))
+                Ltpe(i).Text = IO.Path.GetExtension(ListBox1.Items(i)).TrimStart("."c)
+            Else
+                Lttl(i).Text = ""
+                Ltpe(i).Text = ""
+            End If
+        Next
     End Sub
 
     'Das Formular überschreibt den Löschvorgang, um die Komponentenliste zu bereinigen.

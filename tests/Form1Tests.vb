@@ -7,6 +7,7 @@ Public Class Form1Tests
     Implements IDisposable
 
     Private ReadOnly form As New Form1()
+    Private ReadOnly folders As New List(Of String)
 
     Public Sub New()
         form.Show()
@@ -14,6 +15,9 @@ Public Class Form1Tests
 
     Public Sub Dispose() Implements IDisposable.Dispose
         form.Dispose()
+        For Each folder In folders
+            IO.Directory.Delete(folder, True)
+        Next
     End Sub
 
     ' Raises an event through the control's own protected On... method, as a real input would.
@@ -92,5 +96,66 @@ Public Class Form1Tests
         Raise(form.pB40, "OnClick", EventArgs.Empty)
         Assert.Equal("S123", form.TextBox1.Text)
         Assert.Null(form.pBmain.Image)
+    End Sub
+
+    Private Function FolderWith(ParamArray names() As String) As String
+        Dim folder As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
+        IO.Directory.CreateDirectory(folder)
+        folders.Add(folder)
+        For Each name In names
+            IO.File.WriteAllText(IO.Path.Combine(folder, name), "")
+        Next
+        Return folder
+    End Function
+
+    ' Clicks Browse with the dialog set to the folder, and answers the dialog, once it is open,
+    ' with its OK or its Cancel button.
+    Private Sub Browse(folder As String, ok As Boolean)
+        form.fBrowse.SelectedPath = folder
+        Dim answer As New Timer() With {.Interval = 100}
+        AddHandler answer.Tick,
+            Sub()
+                Dim dialog As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f IsNot form)
+                If dialog IsNot Nothing Then
+                    answer.Stop()
+                    If ok Then dialog.AcceptButton.PerformClick() Else dialog.CancelButton.PerformClick()
+                End If
+            End Sub
+        answer.Start()
+        form.bBrowse.PerformClick()
+        answer.Dispose()
+    End Sub
+
+    Private Function Panels() As String()
+        Return Enumerable.Range(0, 10).Select(Function(i) form.Controls.Find("lTitle" & i, True)(0).Text & "|" &
+                                                         form.Controls.Find("lType" & i, True)(0).Text).ToArray()
+    End Function
+
+    <Fact>
+    Public Sub BrowseShowsTheFolderAndItsFirstPage()
+        Browse(FolderWith(Enumerable.Range(0, 12).Select(Function(i) "old" & i.ToString("D2") & ".wav").ToArray()), True)
+        Dim folder As String = FolderWith("c.mid", "a.txt", "b")
+        Browse(folder, True)
+        Assert.Equal(folder, form.lblPath.Text)
+        Assert.Equal("     " & IO.Path.GetFileName(folder), form.LFolder.Text)
+        Assert.Equal({"a.txt", "b", "c.mid"}, form.ListBox1.Items.Cast(Of String)())
+        Assert.Equal({"a|txt", "b|", "c|mid", "|", "|", "|", "|", "|", "|", "|"}, Panels())
+    End Sub
+
+    <Fact>
+    Public Sub PageOneShowsTheFirstTenFiles()
+        Browse(FolderWith(Enumerable.Range(0, 12).Select(Function(i) "f" & i.ToString("D2") & ".wav").ToArray()), True)
+        form.lTitle0.Text = ""
+        form.bPage0.PerformClick()
+        Assert.Equal(Enumerable.Range(0, 10).Select(Function(i) "f" & i.ToString("D2") & "|wav"), Panels())
+    End Sub
+
+    <Fact>
+    Public Sub BrowseCancelledChangesNothing()
+        Browse(FolderWith("a.txt"), False)
+        Assert.Equal("ValneBex", form.lblPath.Text)
+        Assert.Equal("     ValneBex", form.LFolder.Text)
+        Assert.Empty(form.ListBox1.Items)
+        Assert.Equal("|", Panels()(0))
     End Sub
 End Class
