@@ -5,7 +5,7 @@ Partial Public Class Form1
 
     Private Sub btnPlus_Click(sender As Object, e As EventArgs) Handles btnPlus.Click
         Scroller = True
-        Timer1.Enabled = True
+        Timer1.Enabled = False
         Dim TempStr As String = TextBox1.Text
         Dim FirstCharStr As String = Microsoft.VisualBasic.Left(TempStr, 1)
         ' Val reads only the leading digits and gives 0 for text without them, so a box not ending

@@ -44,6 +44,8 @@ Public Class Form1Tests
             form.TextBox1.Text = stepUp(0)
             form.btnPlus.PerformClick()
             Assert.Equal(stepUp(1), form.TextBox1.Text)
+            ' A click, by the mouse or the keyboard, steps once and leaves no timer running.
+            Assert.False(form.Timer1.Enabled)
         Next
     End Sub
 
