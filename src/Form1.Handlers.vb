@@ -1,15 +1,11 @@
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    'Wird vom Windows Form-Designer benötigt.
-
     Private Sub btnPlus_Click(sender As Object, e As EventArgs) Handles btnPlus.Click
         Scroller = True
         Timer1.Enabled = False
         Dim TempStr As String = TextBox1.Text
         Dim FirstCharStr As String = Microsoft.VisualBasic.Left(TempStr, 1)
-        ' Val reads only the leading digits and gives 0 for text without them, so a box not ending
-        ' in three digits is counted as 0.
         Dim LastNumInt As Integer = CInt(Val(Microsoft.VisualBasic.Right(TempStr, 3)))
         ' T461 is the top of the sequence, so stepping up from it leaves the code unchanged.
         If FirstCharStr = "T" And LastNumInt = 461 Then
@@ -19,7 +15,6 @@ Partial Public Class Form1
             TextBox1.Text = "T001"
         Else
             LastNumInt += 1
-            ' D3 pads to three digits, so S7 becomes S007.
             TextBox1.Text = FirstCharStr & LastNumInt.ToString("D3")
         End If
     End Sub
@@ -148,7 +143,6 @@ Partial Public Class Form1
                 components.Dispose()
             End If
         Finally
-            ' Finally runs the base dispose even if disposing the components throws.
             MyBase.Dispose(disposing)
         End Try
     End Sub

@@ -4,12 +4,6 @@ Partial Public Class Form1
 
     ' Some variables
     Dim pBA() As Object
-    ''' <summary>
-    ''' These arrays are declared without bounds, so each is Nothing until it is assigned, and
-    ''' indexing one before that throws NullReferenceException. Their elements are typed Object, so
-    ''' member calls on them compile only with Option Strict Off and are resolved at run time,
-    ''' without compile-time checks.
-    ''' </summary>
     Dim pIco() As Object
     Dim Lttl() As Object
     Dim Ltpe() As Object
@@ -17,21 +11,9 @@ Partial Public Class Form1
     Dim pNot() As Object
     Dim rBtn() As Object
     Dim bPag() As Object
-    ''' <summary>
-    ''' Without WithEvents, this tooltip's events cannot be bound with a Handles clause, and the
-    ''' field is Nothing until an instance is assigned.
-    ''' </summary>
     Dim toolTip1 As ToolTip
-    ''' <summary>
-    ''' A String field starts as Nothing rather than an empty string. The = operator treats the two
-    ''' as equal, but calling a member such as Length on Nothing throws.
-    ''' </summary>
     Dim IcoDefault As String
     Dim IiType As String
-    ''' <summary>
-    ''' Integer fields start at 0 and the Boolean field starts at False, so a read before any
-    ''' assignment sees those values.
-    ''' </summary>
     Dim listCount As Integer
     Dim whereAreWe As Integer
     Dim selLetter As Integer
